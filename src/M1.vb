@@ -76,20 +76,20 @@ Module M1
 
 
     Public G_PO, G_PS, G_PSc, G_PTxt, G_O, G_H, G_M, G_S As System.Drawing.Graphics
-    Public Pen_PO As Drawing.Pen
-    Public Pen_POx As Drawing.Pen
-    Public Pen_PS As Drawing.Pen
-    Public Pen_PSc As Drawing.Pen
-    Public Pen_O As Drawing.Pen
-    Public Pen_H As Drawing.Pen
-    Public Pen_M As Drawing.Pen
-    Public Pen_S As Drawing.Pen
+    Public Pen_PO As New Drawing.Pen(Color.Black)
+    Public Pen_POx As New Drawing.Pen(Color.Black)
+    Public Pen_PS As New Drawing.Pen(Color.Black)
+    Public Pen_PSc As New Drawing.Pen(Color.Black)
+    Public Pen_O As New Drawing.Pen(Color.Black)
+    Public Pen_H As New Drawing.Pen(Color.Black)
+    Public Pen_M As New Drawing.Pen(Color.Black)
+    Public Pen_S As New Drawing.Pen(Color.Black)
     Public Pen_CS As Drawing.Pen
     Public Pen_CM As Drawing.Pen
     Public Pen_CH As Drawing.Pen
-    Public mBrush As Drawing.SolidBrush
+    Public mBrush As New Drawing.SolidBrush(Color.Black)
     Public mBrush1 As Drawing.SolidBrush
-    Public mcBrush As Drawing.SolidBrush
+    Public mcBrush As New Drawing.SolidBrush(Color.Black)
     Public mFont As Drawing.Font
     Public mFont1 As Drawing.Font
     Public PO As Point
