@@ -282,7 +282,7 @@ Partial Class Form_Option
         '
         'Timer1
         '
-        Me.Timer1.Enabled = True
+        Me.Timer1.Enabled = False
         Me.Timer1.Interval = 10
         '
         'OpenFileDialog1

@@ -103,6 +103,9 @@ Public Class Form_Option
         Catch ex As Exception
         End Try
         TextBox1.Text = Txt_diy
+        ' The fade-in starts here, not when the window is made: a first start makes it, hidden,
+        ' only to write the default options.
+        Timer1.Start()
     End Sub
 
     ''' <summary>
