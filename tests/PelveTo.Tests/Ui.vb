@@ -2,8 +2,8 @@
 
 ''' <summary>
 ''' Runs a test on a thread of its own, as the program runs its windows on one thread. Each thread
-''' gets new My.Forms default instances, so no window is carried from one test to the next, while
-''' M1's fields are shared. Pump lets the windows' timers tick.
+''' gets new My.Forms default instances, so no window is carried from one test to the next. Pump
+''' lets the windows' timers tick.
 ''' </summary>
 Friend Module Ui
     Public ReadOnly Property Forms As PelveTo.My.MyProject.MyForms
@@ -12,7 +12,15 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>
+    ''' Runs the body as a new run of the program: M1's values start from nothing, as in a new
+    ''' process, and the windows are new.
+    ''' </summary>
     Public Sub Run(ByVal body As Action)
+        For Each field As Reflection.FieldInfo In GetType(PelveTo.M1).GetFields()
+            If field.FieldType.IsValueType Then field.SetValue(Nothing, Activator.CreateInstance(field.FieldType))
+            If field.FieldType Is GetType(String) Then field.SetValue(Nothing, Nothing)
+        Next
         Dim failure As Exception = Nothing
         Dim worker As New Threading.Thread(
             Sub()
@@ -36,10 +44,24 @@ Friend Module Ui
         Loop
     End Sub
 
-    ''' <summary>The program's parameter folder, emptied for a first start.</summary>
-    Public Function FirstStart() As String
+    ''' <summary>Raises a control's event as a user's action would, through its protected On method.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal onMethod As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {args})
+    End Sub
+
+    Public Function Param(ByVal name As String) As String
+        Return Path.Combine(Application.StartupPath, "Parameter", name)
+    End Function
+
+    ''' <summary>Empties the program's parameter folder, so that the next start is a first start.</summary>
+    Public Sub FirstStart()
         Dim folder As String = Path.Combine(Application.StartupPath, "Parameter")
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
-        Return folder
+    End Sub
+
+    ''' <summary>Starts the main window as the program does, through its default instance.</summary>
+    Public Function StartMain() As PelveTo.Form1
+        Forms.Form1.Show()
+        Return Forms.Form1
     End Function
 End Module
