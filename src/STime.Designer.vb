@@ -320,7 +320,6 @@ Partial Class STime
         Me.RadioButton8.AutoSize = True
         Me.RadioButton8.Location = New System.Drawing.Point(98, 44)
         Me.RadioButton8.Text = "8"
-        Me.RadioButton8.Checked = True
         Me.RadioButton8.Name = "RadioButton8"
         '
         'RadioButton9
@@ -374,7 +373,6 @@ Partial Class STime
         Me.RadioButton12.AutoSize = True
         Me.RadioButton12.Location = New System.Drawing.Point(54, 20)
         Me.RadioButton12.Text = "2"
-        Me.RadioButton12.Checked = True
         Me.RadioButton12.Name = "RadioButton12"
         '
         'RadioButton13
