@@ -71,6 +71,7 @@ Partial Class Form2
         '
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Location = New System.Drawing.Point(12, 22)
+        Me.RadioButton1.Size = New System.Drawing.Size(59, 16)
         Me.RadioButton1.Text = "倒计时"
         Me.RadioButton1.Name = "RadioButton1"
         '
@@ -85,6 +86,7 @@ Partial Class Form2
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(128, 24)
+        Me.Label1.Size = New System.Drawing.Size(17, 12)
         Me.Label1.Text = "时"
         Me.Label1.Name = "Label1"
         '
@@ -99,6 +101,7 @@ Partial Class Form2
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(180, 24)
+        Me.Label2.Size = New System.Drawing.Size(17, 12)
         Me.Label2.Text = "分"
         Me.Label2.Name = "Label2"
         '
@@ -113,6 +116,7 @@ Partial Class Form2
         '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(232, 24)
+        Me.Label3.Size = New System.Drawing.Size(17, 12)
         Me.Label3.Text = "秒"
         Me.Label3.Name = "Label3"
         '
@@ -120,6 +124,7 @@ Partial Class Form2
         '
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.Location = New System.Drawing.Point(12, 50)
+        Me.RadioButton2.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton2.Text = "指定时间"
         Me.RadioButton2.Name = "RadioButton2"
         '
@@ -134,6 +139,7 @@ Partial Class Form2
         '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(128, 52)
+        Me.Label4.Size = New System.Drawing.Size(17, 12)
         Me.Label4.Text = "时"
         Me.Label4.Name = "Label4"
         '
@@ -148,6 +154,7 @@ Partial Class Form2
         '
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(180, 52)
+        Me.Label5.Size = New System.Drawing.Size(17, 12)
         Me.Label5.Text = "分"
         Me.Label5.Name = "Label5"
         '
@@ -162,6 +169,7 @@ Partial Class Form2
         '
         Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(232, 52)
+        Me.Label6.Size = New System.Drawing.Size(17, 12)
         Me.Label6.Text = "秒"
         Me.Label6.Name = "Label6"
         '
@@ -182,6 +190,7 @@ Partial Class Form2
         '
         Me.RadioButton3.AutoSize = True
         Me.RadioButton3.Location = New System.Drawing.Point(12, 20)
+        Me.RadioButton3.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton3.Text = "关机"
         Me.RadioButton3.Name = "RadioButton3"
         '
@@ -189,6 +198,7 @@ Partial Class Form2
         '
         Me.RadioButton4.AutoSize = True
         Me.RadioButton4.Location = New System.Drawing.Point(96, 20)
+        Me.RadioButton4.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton4.Text = "提醒"
         Me.RadioButton4.Name = "RadioButton4"
         '
@@ -196,6 +206,7 @@ Partial Class Form2
         '
         Me.RadioButton5.AutoSize = True
         Me.RadioButton5.Location = New System.Drawing.Point(12, 48)
+        Me.RadioButton5.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton5.Text = "运行程序"
         Me.RadioButton5.Name = "RadioButton5"
         '
@@ -209,6 +220,7 @@ Partial Class Form2
         '
         Me.RadioButton6.AutoSize = True
         Me.RadioButton6.Location = New System.Drawing.Point(12, 78)
+        Me.RadioButton6.Size = New System.Drawing.Size(71, 16)
         Me.RadioButton6.Text = "打开文件"
         Me.RadioButton6.Name = "RadioButton6"
         '

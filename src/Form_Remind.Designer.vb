@@ -28,6 +28,7 @@ Partial Class Form_Remind
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Location = New System.Drawing.Point(16, 16)
+        Me.CheckBox1.Size = New System.Drawing.Size(95, 16)
         Me.CheckBox1.Text = "开启备忘提醒"
         Me.CheckBox1.Name = "CheckBox1"
         '
@@ -35,6 +36,7 @@ Partial Class Form_Remind
         '
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Location = New System.Drawing.Point(16, 42)
+        Me.CheckBox2.Size = New System.Drawing.Size(95, 16)
         Me.CheckBox2.Text = "以消息框提醒"
         Me.CheckBox2.Name = "CheckBox2"
         '

@@ -101,6 +101,7 @@ Partial Class STime
         '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(10, 22)
+        Me.Label3.Size = New System.Drawing.Size(41, 12)
         Me.Label3.Text = "表盘："
         Me.Label3.Name = "Label3"
         '
@@ -116,6 +117,7 @@ Partial Class STime
         '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(10, 51)
+        Me.Label4.Size = New System.Drawing.Size(41, 12)
         Me.Label4.Text = "外圈："
         Me.Label4.Name = "Label4"
         '
@@ -131,6 +133,7 @@ Partial Class STime
         '
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(10, 80)
+        Me.Label5.Size = New System.Drawing.Size(41, 12)
         Me.Label5.Text = "刻度："
         Me.Label5.Name = "Label5"
         '
@@ -146,6 +149,7 @@ Partial Class STime
         '
         Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(10, 109)
+        Me.Label6.Size = New System.Drawing.Size(53, 12)
         Me.Label6.Text = "小刻度："
         Me.Label6.Name = "Label6"
         '
@@ -161,6 +165,7 @@ Partial Class STime
         '
         Me.Label7.AutoSize = True
         Me.Label7.Location = New System.Drawing.Point(10, 138)
+        Me.Label7.Size = New System.Drawing.Size(41, 12)
         Me.Label7.Text = "时针："
         Me.Label7.Name = "Label7"
         '
@@ -176,6 +181,7 @@ Partial Class STime
         '
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(120, 22)
+        Me.Label8.Size = New System.Drawing.Size(41, 12)
         Me.Label8.Text = "分针："
         Me.Label8.Name = "Label8"
         '
@@ -191,6 +197,7 @@ Partial Class STime
         '
         Me.Label9.AutoSize = True
         Me.Label9.Location = New System.Drawing.Point(120, 51)
+        Me.Label9.Size = New System.Drawing.Size(41, 12)
         Me.Label9.Text = "秒针："
         Me.Label9.Name = "Label9"
         '
@@ -206,6 +213,7 @@ Partial Class STime
         '
         Me.Label10.AutoSize = True
         Me.Label10.Location = New System.Drawing.Point(120, 80)
+        Me.Label10.Size = New System.Drawing.Size(41, 12)
         Me.Label10.Text = "中心："
         Me.Label10.Name = "Label10"
         '
@@ -221,6 +229,7 @@ Partial Class STime
         '
         Me.Label11.AutoSize = True
         Me.Label11.Location = New System.Drawing.Point(120, 109)
+        Me.Label11.Size = New System.Drawing.Size(41, 12)
         Me.Label11.Text = "文字："
         Me.Label11.Name = "Label11"
         '
@@ -236,6 +245,7 @@ Partial Class STime
         '
         Me.Label12.AutoSize = True
         Me.Label12.Location = New System.Drawing.Point(120, 138)
+        Me.Label12.Size = New System.Drawing.Size(41, 12)
         Me.Label12.Text = "数字："
         Me.Label12.Name = "Label12"
         '
@@ -270,6 +280,7 @@ Partial Class STime
         '
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Location = New System.Drawing.Point(10, 20)
+        Me.RadioButton1.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton1.Text = "1"
         Me.RadioButton1.Name = "RadioButton1"
         '
@@ -277,6 +288,7 @@ Partial Class STime
         '
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.Location = New System.Drawing.Point(54, 20)
+        Me.RadioButton2.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton2.Text = "2"
         Me.RadioButton2.Name = "RadioButton2"
         '
@@ -284,6 +296,7 @@ Partial Class STime
         '
         Me.RadioButton3.AutoSize = True
         Me.RadioButton3.Location = New System.Drawing.Point(98, 20)
+        Me.RadioButton3.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton3.Text = "3"
         Me.RadioButton3.Name = "RadioButton3"
         '
@@ -291,6 +304,7 @@ Partial Class STime
         '
         Me.RadioButton4.AutoSize = True
         Me.RadioButton4.Location = New System.Drawing.Point(142, 20)
+        Me.RadioButton4.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton4.Text = "4"
         Me.RadioButton4.Name = "RadioButton4"
         '
@@ -298,6 +312,7 @@ Partial Class STime
         '
         Me.RadioButton5.AutoSize = True
         Me.RadioButton5.Location = New System.Drawing.Point(186, 20)
+        Me.RadioButton5.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton5.Text = "5"
         Me.RadioButton5.Name = "RadioButton5"
         '
@@ -305,6 +320,7 @@ Partial Class STime
         '
         Me.RadioButton6.AutoSize = True
         Me.RadioButton6.Location = New System.Drawing.Point(10, 44)
+        Me.RadioButton6.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton6.Text = "6"
         Me.RadioButton6.Name = "RadioButton6"
         '
@@ -312,6 +328,7 @@ Partial Class STime
         '
         Me.RadioButton7.AutoSize = True
         Me.RadioButton7.Location = New System.Drawing.Point(54, 44)
+        Me.RadioButton7.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton7.Text = "7"
         Me.RadioButton7.Name = "RadioButton7"
         '
@@ -319,6 +336,7 @@ Partial Class STime
         '
         Me.RadioButton8.AutoSize = True
         Me.RadioButton8.Location = New System.Drawing.Point(98, 44)
+        Me.RadioButton8.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton8.Text = "8"
         Me.RadioButton8.Name = "RadioButton8"
         '
@@ -326,6 +344,7 @@ Partial Class STime
         '
         Me.RadioButton9.AutoSize = True
         Me.RadioButton9.Location = New System.Drawing.Point(142, 44)
+        Me.RadioButton9.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton9.Text = "9"
         Me.RadioButton9.Name = "RadioButton9"
         '
@@ -333,6 +352,7 @@ Partial Class STime
         '
         Me.RadioButton10.AutoSize = True
         Me.RadioButton10.Location = New System.Drawing.Point(186, 44)
+        Me.RadioButton10.Size = New System.Drawing.Size(35, 16)
         Me.RadioButton10.Text = "10"
         Me.RadioButton10.Name = "RadioButton10"
         '
@@ -340,6 +360,7 @@ Partial Class STime
         '
         Me.Label_Now.AutoSize = True
         Me.Label_Now.Location = New System.Drawing.Point(200, 70)
+        Me.Label_Now.Size = New System.Drawing.Size(11, 12)
         Me.Label_Now.Text = "8"
         Me.Label_Now.Name = "Label_Now"
         '
@@ -347,6 +368,7 @@ Partial Class STime
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(10, 70)
+        Me.Label1.Size = New System.Drawing.Size(65, 12)
         Me.Label1.Text = "当前样式："
         Me.Label1.Name = "Label1"
         '
@@ -365,6 +387,7 @@ Partial Class STime
         '
         Me.RadioButton11.AutoSize = True
         Me.RadioButton11.Location = New System.Drawing.Point(10, 20)
+        Me.RadioButton11.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton11.Text = "1"
         Me.RadioButton11.Name = "RadioButton11"
         '
@@ -372,6 +395,7 @@ Partial Class STime
         '
         Me.RadioButton12.AutoSize = True
         Me.RadioButton12.Location = New System.Drawing.Point(54, 20)
+        Me.RadioButton12.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton12.Text = "2"
         Me.RadioButton12.Name = "RadioButton12"
         '
@@ -379,6 +403,7 @@ Partial Class STime
         '
         Me.RadioButton13.AutoSize = True
         Me.RadioButton13.Location = New System.Drawing.Point(98, 20)
+        Me.RadioButton13.Size = New System.Drawing.Size(29, 16)
         Me.RadioButton13.Text = "3"
         Me.RadioButton13.Name = "RadioButton13"
         '
@@ -386,6 +411,7 @@ Partial Class STime
         '
         Me.Label_c.AutoSize = True
         Me.Label_c.Location = New System.Drawing.Point(150, 22)
+        Me.Label_c.Size = New System.Drawing.Size(11, 12)
         Me.Label_c.Text = "2"
         Me.Label_c.Name = "Label_c"
         '
@@ -393,6 +419,7 @@ Partial Class STime
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Location = New System.Drawing.Point(9, 190)
+        Me.CheckBox1.Size = New System.Drawing.Size(71, 16)
         Me.CheckBox1.Text = "显示时钟"
         Me.CheckBox1.Name = "CheckBox1"
         '
@@ -400,6 +427,7 @@ Partial Class STime
         '
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Location = New System.Drawing.Point(100, 190)
+        Me.CheckBox2.Size = New System.Drawing.Size(71, 16)
         Me.CheckBox2.Text = "表盘皮肤"
         Me.CheckBox2.Name = "CheckBox2"
         '
@@ -407,6 +435,7 @@ Partial Class STime
         '
         Me.CheckBox3.AutoSize = True
         Me.CheckBox3.Location = New System.Drawing.Point(190, 190)
+        Me.CheckBox3.Size = New System.Drawing.Size(59, 16)
         Me.CheckBox3.Text = "下划线"
         Me.CheckBox3.Name = "CheckBox3"
         '
@@ -414,6 +443,7 @@ Partial Class STime
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(250, 172)
+        Me.Label2.Size = New System.Drawing.Size(65, 12)
         Me.Label2.Text = "中心文字："
         Me.Label2.Name = "Label2"
         '
