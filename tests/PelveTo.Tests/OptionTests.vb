@@ -180,12 +180,20 @@ Public Class OptionTests
     End Sub
 
     <Fact>
-    Public Sub CountdownDateShowsTheDaysToItAndAboutShowsHelp()
+    Public Sub CountdownDateShowsTheDaysToIt()
         Ui.FirstStart()
         Ui.Run(Sub()
                    Dim options As PelveTo.Form_Option = OpenOptions(Ui.StartMain())
                    options.DateTimePicker1.Value = Today.AddDays(3).AddHours(20)
                    Assert.Equal("3天", options.Label14.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsHelp()
+        Ui.FirstStart()
+        Ui.Run(Sub()
+                   Dim options As PelveTo.Form_Option = OpenOptions(Ui.StartMain())
                    Ui.Forms.Form3_Help.Close()
                    options.Button2.PerformClick()
                    Assert.True(Ui.Forms.Form3_Help.Visible)
