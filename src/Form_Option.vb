@@ -10,13 +10,17 @@ Public Class Form_Option
     ''' </summary>
     Dim CloseSign As Boolean = False
 
+    ''' <summary>The player's volume and the voice folder as last stored. Exit puts them back.</summary>
+    Dim StoredVolume As Integer
+    Dim StoredAddress As String
+
     ''' <summary>
-    ''' A close request is refused while the window is still mostly opaque. The title-bar close
-    ''' button is ignored once the window is shown, and only the fade-out's own Me.Close() at below
-    ''' 0.2 gets through.
+    ''' A user's close request is refused while the window is still mostly opaque. The title-bar
+    ''' close button is ignored once the window is shown, and only the fade-out's own Me.Close() at
+    ''' below 0.2 gets through. An application exit or a system shutdown is never refused.
     ''' </summary>
     Private Sub Form_Option_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.Opacity > 0.2 Then
+        If Me.Opacity > 0.2 And e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub
@@ -43,6 +47,7 @@ Public Class Form_Option
                 Radio2_Me.Checked = True
         End Select
         Txt_BySelfAddress.Text = SVAddress
+        StoredAddress = SVAddress
 
         Select Case JG
             Case 1
@@ -62,6 +67,7 @@ Public Class Form_Option
         ' The player's volume and the TrackBar both run from 0 to 100, so the value is copied as
         ' it stands.
         TrackBar1.Value = Form1.AxWindowsMediaPlayer1.settings.volume
+        StoredVolume = TrackBar1.Value
 
         If TransparentOpen = 1 Then
             CheckBox1.Checked = True
@@ -110,7 +116,8 @@ Public Class Form_Option
 
     ''' <summary>
     ''' Puts the transparency and custom-colour checkboxes back to the stored TransparentOpen and
-    ''' SelfColor, which undoes any unsaved preview on Form1.
+    ''' SelfColor, then the stored colours, volume and voice folder, which undoes any unsaved
+    ''' preview on Form1.
     ''' </summary>
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         If CheckBox1.Checked = True And TransparentOpen = 0 Then
@@ -130,6 +137,9 @@ Public Class Form_Option
             CheckBox2.Checked = True
             SetColor()
         End If
+        SetColor()
+        Form1.AxWindowsMediaPlayer1.settings.volume = StoredVolume
+        SVAddress = StoredAddress
         ' This must come after the checkbox reverts. Their CheckedChanged handlers enlarge Form1
         ' to 136x138.
         If DTSign = False Then
@@ -183,6 +193,8 @@ Public Class Form_Option
         ' Disabled first, so Save comes back only after the next edit.
         Button_Save.Enabled = False
         OftenParameterWriteTxt()
+        StoredVolume = TrackBar1.Value
+        StoredAddress = SVAddress
     End Sub
 
     ''' <summary>
@@ -195,7 +207,7 @@ Public Class Form_Option
         FolderBrowserDialog1.Description = "指定自定义语音文件夹" & vbNewLine & "备注：语音文件仅支持 .wav 、.wma、.mp3 三种音乐文件格式！"
         FolderBrowserDialog1.ShowDialog()
         Txt_BySelfAddress.Text = FolderBrowserDialog1.SelectedPath
-        ' SVAddress changes at once, before Save is pressed.
+        ' SVAddress changes at once, before Save is pressed. Exit puts it back.
         SVAddress = FolderBrowserDialog1.SelectedPath
         If Not SAddress = SVAddress Then
             Button_Save.Enabled = True
@@ -334,6 +346,7 @@ Public Class Form_Option
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Button3.BackColor = Me.ColorDialog1.Color
             Form1.BackColor = Me.ColorDialog1.Color
+            If CheckBox1.Checked Then Form1.TransparencyKey = Form1.BackColor
         End If
     End Sub
 

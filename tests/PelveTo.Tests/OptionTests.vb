@@ -95,6 +95,42 @@ Public Class OptionTests
     End Sub
 
     <Fact>
+    Public Sub ReturnPutsBackTheStoredColoursVolumeAndFolder()
+        Ui.FirstStart()
+        Ui.Run(Sub()
+                   Dim main As PelveTo.Form1 = Ui.StartMain()
+                   Dim options As PelveTo.Form_Option = OpenOptions(main)
+                   options.CheckBox2.Checked = True
+                   options.Button_Save.PerformClick()
+                   Dim stored As Integer = main.AxWindowsMediaPlayer1.settings.volume
+                   options.TrackBar1.Value = 20
+                   Ui.Raise(options.TrackBar1, "OnScroll", EventArgs.Empty)
+                   Ui.Answer(Sub() options.ColorDialog1.Color = Color.Red)
+                   options.Button3.PerformClick()
+                   Assert.Equal(Color.Red.ToArgb, main.BackColor.ToArgb)
+                   options.Button_Exit.PerformClick()
+                   Assert.Equal(Color.Blue.ToArgb, main.BackColor.ToArgb)
+                   Assert.Equal(stored, main.AxWindowsMediaPlayer1.settings.volume)
+                   Ui.Pump(800)
+                   Ui.Answer(Sub() Ui.Forms.Form_Option.FolderBrowserDialog1.SelectedPath = "D:\语音")
+                   OpenOptions(main).Button1.PerformClick()
+                   Ui.Forms.Form_Option.Button_Exit.PerformClick()
+                   Ui.Pump(800)
+                   Assert.Equal("C:\", OpenOptions(main).Txt_BySelfAddress.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApplicationExitClosesTheOpenOptions()
+        Ui.FirstStart()
+        Ui.Run(Sub()
+                   Dim options As PelveTo.Form_Option = OpenOptions(Ui.StartMain())
+                   Application.Exit()
+                   Assert.True(options.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OpacityBoxTakesDigitsKeepsItsRangeAndPreviews()
         Ui.FirstStart()
         Ui.Run(Sub()
@@ -155,6 +191,11 @@ Public Class OptionTests
                    options.CheckBox1.Checked = True
                    Assert.Equal(Color.Black.ToArgb, main.TransparencyKey.ToArgb)
                    Assert.Equal(Color.Transparent, main.Panel_Z.BackColor)
+                   options.CheckBox2.Checked = True
+                   Ui.Answer(Sub() options.ColorDialog1.Color = Color.Red)
+                   options.Button3.PerformClick()
+                   Assert.Equal(Color.Red.ToArgb, main.TransparencyKey.ToArgb)
+                   options.CheckBox2.Checked = False
                    options.CheckBox1.Checked = False
                    Assert.True(main.TransparencyKey.IsEmpty)
                    Assert.Equal(Color.WhiteSmoke.ToArgb, main.Panel_Z.BackColor.ToArgb)

@@ -49,6 +49,26 @@ Friend Module Ui
         target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {args})
     End Sub
 
+    ''' <summary>
+    ''' Answers the next modal dialog with OK after the pick given, as a user's pick and OK would.
+    ''' A timer does it, as the dialog holds the thread until it is answered.
+    ''' </summary>
+    Public Sub Answer(ByVal pick As Action)
+        Dim answerTimer As New Timer With {.Interval = 50}
+        AddHandler answerTimer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    If open.Modal Then
+                        answerTimer.Stop()
+                        pick()
+                        open.DialogResult = DialogResult.OK
+                        Exit For
+                    End If
+                Next
+            End Sub
+        answerTimer.Start()
+    End Sub
+
     Public Function Param(ByVal name As String) As String
         Return Path.Combine(Application.StartupPath, "Parameter", name)
     End Function
