@@ -27,6 +27,14 @@ Public Class Form1
         RemindLogInReadTxt()
         Me.Location = New Point(Form1_X, Form1_Y)
         NotifyIcon1.Visible = (MyTaskbar = 1)
+        ' A stored transparency keys the background out as the options window's check box does.
+        If TransparentOpen = 1 Then
+            TransparencyKey = BackColor
+            Panel_Z.BackColor = Color.Transparent
+            Panel_D.BackColor = Color.Transparent
+            Label1.BackColor = Color.Transparent
+            Label3.BackColor = Color.Transparent
+        End If
         If RemindOpen Then
             ToolStripMenuItem5.Text = "备忘录(已开启)"
         Else

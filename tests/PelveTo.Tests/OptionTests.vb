@@ -44,6 +44,7 @@ Public Class OptionTests
                    Dim options As PelveTo.Form_Option = OpenOptions(Ui.StartMain())
                    options.Radio4_Muc.Checked = True
                    options.CheckBox2.Checked = True
+                   options.CheckBox1.Checked = True
                    options.TrackBar1.Value = 30
                    options.Button_Save.PerformClick()
                    Assert.False(options.Button_Save.Enabled)
@@ -55,7 +56,8 @@ Public Class OptionTests
                    Assert.Equal(30, main.AxWindowsMediaPlayer1.settings.volume)
                    Assert.Equal(Color.Blue.ToArgb, main.BackColor.ToArgb)
                    Assert.Equal(Color.Red.ToArgb, main.Label_Z2.ForeColor.ToArgb)
-                   Assert.Equal(Color.White.ToArgb, main.Panel_D.BackColor.ToArgb)
+                   Assert.Equal(Color.Blue.ToArgb, main.TransparencyKey.ToArgb)
+                   Assert.Equal(Color.Transparent, main.Panel_D.BackColor)
                End Sub)
     End Sub
 
