@@ -162,9 +162,7 @@ Public Class Form_Option
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If CloseSign Then
             If Me.Opacity >= 0.2 Then
-                Dim ops As Single = Me.Opacity
-                ops = ops - 0.05
-                Me.Opacity = ops
+                Me.Opacity = Me.Opacity - 0.05
             Else
                 CloseSign = False
                 Timer1.Stop()
@@ -174,9 +172,7 @@ Public Class Form_Option
             ' Fade-in starts from the designer's 0.01 and adds 0.05 per tick. On the twelfth tick
             ' it passes 0.6 (0.61) and jumps to 0.98.
             If Me.Opacity < 0.9 Then
-                Dim ops As Single = Me.Opacity
-                ops = ops + 0.05
-                Me.Opacity = ops
+                Me.Opacity = Me.Opacity + 0.05
                 If Me.Opacity > 0.6 Then
                     Me.Opacity = 0.98
                 End If
@@ -257,7 +253,7 @@ Public Class Form_Option
 
     Private Sub Txt_MOpacity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_MOpacity.KeyPress
         ' Enter is also outside 0 to 9, so the filter below swallows it after focusing.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             Txt_MOpacity.Focus()
         End If
         If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> vbBack Then
@@ -275,8 +271,7 @@ Public Class Form_Option
         If Val(Txt_MOpacity.Text) > 100 Or Txt_MOpacity.Text.Length > 3 Then
             Txt_MOpacity.Text = 100
         End If
-        Dim s As String = Txt_MOpacity.Text
-        If Val(s) < 1 Then
+        If Val(Txt_MOpacity.Text) < 1 Then
             Txt_MOpacity.Text = 1
         End If
         Form1.Opacity = Val(Txt_MOpacity.Text) * 0.01
@@ -436,10 +431,8 @@ Public Class Form_Option
             Form1.Label1.BackColor = Color.Transparent
             Form1.Label3.BackColor = Color.Transparent
         Else
-            ' An unassigned Color is Color.Empty, and an empty TransparencyKey turns colour keying
-            ' off.
-            Dim ClothColor As Color
-            Form1.TransparencyKey = ClothColor
+            ' An empty TransparencyKey turns colour keying off.
+            Form1.TransparencyKey = Color.Empty
             If CheckBox2.Checked Then
                 Form1.Label3.BackColor = Color.FromArgb(b9)
                 Form1.Label1.BackColor = Color.FromArgb(b9)
@@ -479,7 +472,7 @@ Public Class Form_Option
         Button_Save.Enabled = True
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxDate.CheckedChanged
+    Private Sub CheckBoxDate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxDate.CheckedChanged
         Button_Save.Enabled = True
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
