@@ -212,9 +212,7 @@ Module M1
     Public Sub OftenParameterWriteTxt()
         Dim OPWSw As System.IO.StreamWriter
         OPWSw = New System.IO.StreamWriter(OptionParameter)
-        Dim OPSCase As Boolean
-        OPSCase = True
-        Select Case OPSCase
+        Select Case True
             Case Form_Option.Radio1_Man.Checked = True
                 Vchoice = 1
                 OPWSw.WriteLine(1)
@@ -236,8 +234,7 @@ Module M1
         End Select
         OPWSw.WriteLine(Form_Option.Txt_BySelfAddress.Text)
         SVAddress = Form_Option.Txt_BySelfAddress.Text
-        OPSCase = True
-        Select Case OPSCase
+        Select Case True
             Case Form_Option.Radio_half.Checked = True
                 JG = 1
                 OPWSw.WriteLine(1)
@@ -399,9 +396,7 @@ Module M1
             TWay = 0
             OPWSw.WriteLine(0)
         End If
-        Dim OPSCase As Boolean
-        OPSCase = True
-        Select Case OPSCase
+        Select Case True
             Case Form2.RadioButton3.Checked = True
                 MissionWay = 0
                 OPWSw.WriteLine(0)
@@ -523,9 +518,7 @@ Module M1
         STime.Button12.BackColor = mcBrush.Color
 
         STime.Label_Now.Text = OPRSw.ReadLine
-        Dim M_S As Double
-        M_S = Val(STime.Label_Now.Text)
-        Select Case M_S
+        Select Case Val(STime.Label_Now.Text)
             Case 1
                 STime.RadioButton1.Checked = True
             Case 2
@@ -578,9 +571,7 @@ Module M1
 
 
         STime.Label_c.Text = Val(OPRSw.ReadLine)
-        Dim M_S2 As Double
-        M_S2 = Val(STime.Label_c.Text)
-        Select Case M_S2
+        Select Case Val(STime.Label_c.Text)
             Case 1
                 STime.RadioButton11.Checked = True
             Case 2
