@@ -27,20 +27,25 @@ Public Class Form1
         RemindLogInReadTxt()
         Me.Location = New Point(Form1_X, Form1_Y)
         NotifyIcon1.Visible = (MyTaskbar = 1)
-        ' A stored transparency keys the background out as the options window's check box does.
-        If TransparentOpen = 1 Then
-            TransparencyKey = BackColor
-            Panel_Z.BackColor = Color.Transparent
-            Panel_D.BackColor = Color.Transparent
-            Label1.BackColor = Color.Transparent
-            Label3.BackColor = Color.Transparent
-        End If
+        If TransparentOpen = 1 Then KeyOutBackground()
         If RemindOpen Then
             ToolStripMenuItem5.Text = "备忘录(已开启)"
         Else
             ToolStripMenuItem5.Text = "备忘录(已关闭)"
         End If
         Timer1_Tick(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Transparency: the background colour is keyed out, and the panels and the divider labels
+    ''' become see-through. The start and the options window both use it.
+    ''' </summary>
+    Friend Sub KeyOutBackground()
+        TransparencyKey = BackColor
+        Panel_Z.BackColor = Color.Transparent
+        Panel_D.BackColor = Color.Transparent
+        Label1.BackColor = Color.Transparent
+        Label3.BackColor = Color.Transparent
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -326,13 +326,7 @@ Public Class Form_Option
         End If
         ' Runs after the colours are set because the transparency key must follow the new
         ' Form1.BackColor. Otherwise the old background colour would stay keyed out.
-        If CheckBox1.Checked Then
-            Form1.TransparencyKey = Form1.BackColor
-            Form1.Panel_Z.BackColor = Color.Transparent
-            Form1.Panel_D.BackColor = Color.Transparent
-            Form1.Label1.BackColor = Color.Transparent
-            Form1.Label3.BackColor = Color.Transparent
-        End If
+        If CheckBox1.Checked Then Form1.KeyOutBackground()
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -425,11 +419,7 @@ Public Class Form_Option
     End Sub
     Public Sub SetTransparent()
         If CheckBox1.Checked Then
-            Form1.TransparencyKey = Form1.BackColor
-            Form1.Panel_Z.BackColor = Color.Transparent
-            Form1.Panel_D.BackColor = Color.Transparent
-            Form1.Label1.BackColor = Color.Transparent
-            Form1.Label3.BackColor = Color.Transparent
+            Form1.KeyOutBackground()
         Else
             ' An empty TransparencyKey turns colour keying off.
             Form1.TransparencyKey = Color.Empty
